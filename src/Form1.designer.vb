@@ -354,6 +354,7 @@ Partial Class Form1
         Me.rch_SettingsDefault.ReadOnly = True
         Me.rch_SettingsDefault.Size = New System.Drawing.Size(81, 38)
         Me.rch_SettingsDefault.TabIndex = 37
+        Me.rch_SettingsDefault.WordWrap = False
         Me.rch_SettingsDefault.Text = "SettingsVersion=3.5" & Global.Microsoft.VisualBasic.ChrW(10) & "EmailSender=Notifications@PingTest.example" & Global.Microsoft.VisualBasic.ChrW(10) & "EmailRecipient=YourEma" & _
     "il@YourDomain.com" & Global.Microsoft.VisualBasic.ChrW(10) & "EmailHost=smtp.charter.net" & Global.Microsoft.VisualBasic.ChrW(10) & "EmailPort=25" & Global.Microsoft.VisualBasic.ChrW(10) & "Threshold_Down=10" & Global.Microsoft.VisualBasic.ChrW(10) & "Threshold_Up=10" & Global.Microsoft.VisualBasic.ChrW(10) & "SuccessfulTest=False"
         '
@@ -466,6 +467,7 @@ Partial Class Form1
         Me.rch_UpdateScript.Name = "rch_UpdateScript"
         Me.rch_UpdateScript.Size = New System.Drawing.Size(111, 47)
         Me.rch_UpdateScript.TabIndex = 45
+        Me.rch_UpdateScript.WordWrap = False
         Me.rch_UpdateScript.Text = resources.GetString("rch_UpdateScript.Text")
         '
         'Button3
@@ -642,6 +644,7 @@ Partial Class Form1
         Me.rch_DefaultIPHistory.Name = "rch_DefaultIPHistory"
         Me.rch_DefaultIPHistory.Size = New System.Drawing.Size(101, 21)
         Me.rch_DefaultIPHistory.TabIndex = 34
+        Me.rch_DefaultIPHistory.WordWrap = False
         Me.rch_DefaultIPHistory.Text = "# Add IP addresses or names, one per line (no blank lines)" & Global.Microsoft.VisualBasic.ChrW(10) & "# A description can be added after a semicolon" & Global.Microsoft.VisualBasic.ChrW(10) & "#"
         '
         'LabelPingEndTime
