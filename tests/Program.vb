@@ -1,0 +1,86 @@
+' Starts Ping Test as My.Application does, in an empty working folder of its own, and drives it:
+' pumps the message loop, and answers the message boxes that the program shows.
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Program
+    ' The update site stand-in (stubs/update-site), served on 127.0.0.1 by tests/run.
+    Public Const UpdateSite As String = "http://127.0.0.1"
+    ' The version that the stand-in names, so that a start finds no newer one.
+    Public Const SiteVersion As Double = 10.0
+
+    ' Captions of the message boxes answered since the last Start.
+    Public ReadOnly Boxes As New List(Of String)
+    Public BoxAnswer As DialogResult = DialogResult.OK
+    ' What to do, once, with the next window of a form class (by name) when it shows.
+    Public ReadOnly OnShown As New Dictionary(Of String, Action(Of Form))
+    ' The first failure inside such an action; Finish throws it.
+    Private Failure As Exception
+
+    Private WithEvents Answerer As Windows.Forms.Timer
+
+    ' A new working folder, then the Form1 default instance shown, its Load done.
+    Public Function Start(Optional folder As String = Nothing) As Global.PingTest.Form1
+        If folder Is Nothing Then folder = Path.Combine(Path.GetTempPath(), "pingtest-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Directory.SetCurrentDirectory(folder)
+        Boxes.Clear()
+        OnShown.Clear()
+        BoxAnswer = DialogResult.OK
+        If Answerer Is Nothing Then Answerer = New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+        Dim form = Global.PingTest.My.MyProject.Forms.Form1
+        form.UpdateSiteDomain = UpdateSite
+        form.VersionNum = SiteVersion
+        form.Show()
+        Pump(Function() form.menu_CheckForUpdates.Enabled)
+        Return form
+    End Function
+
+    Public Sub Finish()
+        Dim form = Global.PingTest.My.MyProject.Forms.Form1
+        form.Close()
+        Pump(Function() form.IsDisposed)
+        Global.PingTest.My.MyProject.Forms.Form1 = Nothing
+        Dim failed = Failure
+        Failure = Nothing
+        If failed IsNot Nothing Then Throw failed
+    End Sub
+
+    ' Pumps the message loop until the condition holds; fails after the timeout.
+    Public Sub Pump(condition As Func(Of Boolean), Optional seconds As Double = 10)
+        Dim deadline = Now.AddSeconds(seconds)
+        Do Until condition()
+            If Now > deadline Then Throw New TimeoutException("Condition not met in " & seconds & " s")
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ' Pumps the message loop for the given time.
+    Public Sub Wait(seconds As Double)
+        Dim deadline = Now.AddSeconds(seconds)
+        Pump(Function() Now > deadline, seconds + 1)
+    End Sub
+
+    ' Closes every open message box, on whichever thread it runs, with BoxAnswer, and hands each
+    ' window awaited in OnShown to its action.
+    Private Sub Answer() Handles Answerer.Tick
+        For Each box In Application.OpenForms.Cast(Of Form).ToList()
+            Dim action As Action(Of Form) = Nothing
+            If box.Visible AndAlso OnShown.TryGetValue(box.GetType().Name, action) Then
+                OnShown.Remove(box.GetType().Name)
+                Try
+                    action(box)
+                Catch ex As Exception
+                    If Failure Is Nothing Then Failure = ex
+                    box.Close()
+                End Try
+            ElseIf box.GetType().Name = "MessageBoxForm" AndAlso box.Visible Then
+                Boxes.Add(box.Text)
+                Dim answer = BoxAnswer
+                box.BeginInvoke(Sub() box.DialogResult = answer)
+            End If
+        Next
+    End Sub
+End Module

@@ -1,0 +1,29 @@
+Public Class StartTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Finish()
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartWritesDefaultsAndSecondStartReadsThem()
+        Dim form = Start()
+        Dim folder = Directory.GetCurrentDirectory()
+        Assert.True(Directory.Exists(Path.Combine(folder, "PING", "Logs")))
+        Dim settings = File.ReadAllLines(Path.Combine(folder, "PING", "Settings.txt"))
+        Assert.Contains("EmailHost=smtp.charter.net", settings)
+        Assert.Contains("SuccessfulTest=False", settings)
+        Dim history = File.ReadAllLines(Path.Combine(folder, "PING", "IPHistory.txt"))
+        Assert.Contains("8.8.8.8;Google DNS", history)
+        Assert.Equal({"8.8.8.8", "8.8.4.4"}, form.combo_A1.Items.Cast(Of String)())
+        Assert.Equal(10, form.Threshold_Down)
+        Assert.Equal("v10", form.lbl_version.Text)
+        Assert.Empty(Boxes)
+        Finish()
+
+        File.WriteAllText(Path.Combine(folder, "PING", "IPHistory.txt"), "127.0.0.1;Me" & vbCrLf & "localhost")
+        form = Start(folder)
+        Assert.Equal({"127.0.0.1", "localhost"}, form.combo_A4.Items.Cast(Of String)())
+        Assert.Equal(settings, File.ReadAllLines(Path.Combine(folder, "PING", "Settings.txt")))
+    End Sub
+End Class

@@ -1,0 +1,56 @@
+Imports System.Windows.Forms.DataVisualization.Charting
+
+Public Class WindowTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Finish()
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsVersionAndItsCheckboxTurnsDebugModeOnAndOff()
+        Dim form = Start()
+        Dim about As Global.PingTest.AboutWindow = Nothing
+        OnShown("AboutWindow") = Sub(w)
+                                     about = w
+                                     Assert.Contains("Version 10", about.rchtxt_About1.Text)
+                                     Assert.Contains("Build Date 02/04/2017", about.rchtxt_About1.Text)
+                                     Assert.NotEmpty(about.RichTextBox1.Text)
+                                     about.chk_Debug.Focus()
+                                     about.chk_Debug.Checked = True
+                                 End Sub
+        form.ToolStripMenuItem1.PerformClick()
+        Assert.False(about.Visible)
+        Assert.True(form.DebugModeOn)
+        Assert.Equal("Ping Test (DEBUG)", form.Text)
+        Assert.True(form.Menu_Debug.Visible)
+
+        OnShown("AboutWindow") = Sub(w)
+                                     about = w
+                                     Assert.True(about.chk_Debug.Checked)
+                                     about.chk_Debug.Focus()
+                                     about.chk_Debug.Checked = False
+                                 End Sub
+        form.ToolStripMenuItem1.PerformClick()
+        Assert.False(form.DebugModeOn)
+        Assert.Equal("Ping Test", form.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DebugModeSetsTimerSpeedAndOpensComparisonGraph()
+        Dim form = Start()
+        form.DebugMode()
+        Assert.Equal("Timer speed: 2000", form.lbl_TimerSpeed.Text)
+        form.Menu_Debug_SpeedInMS.SelectedIndex = 0
+        Assert.Equal(100, form.PingTimer.Interval)
+        Assert.Equal("Timer speed: 100", form.lbl_TimerSpeed.Text)
+
+        Dim points As Integer = 0
+        OnShown("Correlation") = Sub(w)
+                                     points = CType(w, Global.PingTest.Correlation).Chart1.Series("Series1").Points.Count
+                                     w.Close()
+                                 End Sub
+        form.OpenComparisonToolStripMenuItem.PerformClick()
+        Assert.Equal(2, points)
+    End Sub
+End Class
