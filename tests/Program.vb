@@ -9,6 +9,7 @@ Public Module Program
     Public Const UpdateSite As String = "http://127.0.0.1"
     ' The version that the stand-in names, so that a start finds no newer one.
     Public Const SiteVersion As Double = 10.0
+    Public ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
 
     ' Captions of the message boxes answered since the last Start.
     Public ReadOnly Boxes As New List(Of String)
