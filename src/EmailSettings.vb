@@ -30,6 +30,8 @@ Public Class EmailSettings
         OriginalEmailRecipient = Form1.EmailRecipient
         OriginalEmailHost = Form1.EmailHost
         OriginalEmailPort = Form1.EmailPort
+        OriginalThreshold_Down = Form1.Threshold_Down
+        OriginalThreshold_Up = Form1.Threshold_Up
     End Sub
     Private Sub SaveBackToMain()
         Form1.EmailSender = txt_Sender.Text
@@ -52,14 +54,16 @@ Public Class EmailSettings
     End Sub
     
     ''' <summary>
-    ''' Only sender, recipient, server and port are restored; the thresholds keep their current
-    ''' values and are saved with them.
+    ''' Restores sender, recipient, server, port and thresholds as they were when the window opened,
+    ''' and saves them.
     ''' </summary>
     Private Sub btn_Revert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Revert.Click
         txt_Sender.Text = OriginalEmailSender
         txt_Recipient.Text = OriginalEmailRecipient
         txt_Server.Text = OriginalEmailHost
         num_Port.Value = OriginalEmailPort
+        num_ThresholdDown.Value = OriginalThreshold_Down
+        num_ThresholdUp.Value = OriginalThreshold_Up
         SaveBackToMain()
         Form1.UpdateSettingsFile()
         btn_Close.Text = "Close"

@@ -349,7 +349,7 @@ Partial Public Class Form1
             Dim smtp As New SmtpClient
             smtp.Host = EmailHost
             smtp.DeliveryMethod = SmtpDeliveryMethod.Network 'required for gmail smtp
-            smtp.UseDefaultCredentials = True
+            smtp.Credentials = CredentialCache.DefaultNetworkCredentials
             smtp.Port = EmailPort 'Required for gmail: 25 [may be set to 465 instead for ssl, might be available if port 25 is blocked or something]
             smtp.Send(mail)
             mail = Nothing

@@ -38,15 +38,25 @@ Public Module Program
         Return form
     End Function
 
+    ' Closes every window and drops the Form1 default instance.
     Public Sub Finish()
         Dim form = Global.PingTest.My.MyProject.Forms.Form1
-        form.Close()
+        For Each window In Application.OpenForms.Cast(Of Form).ToList()
+            window.Close()
+        Next
         Pump(Function() form.IsDisposed)
         Global.PingTest.My.MyProject.Forms.Form1 = Nothing
         Dim failed = Failure
         Failure = Nothing
         If failed IsNot Nothing Then Throw failed
     End Sub
+
+    ' The messages that the SMTP server started by tests/run received for this recipient.
+    Public Function MailsTo(recipient As String) As List(Of String)
+        Dim folder = Path.Combine(Environment.GetEnvironmentVariable("PINGTEST_MAILDIR"), "new")
+        If Not Directory.Exists(folder) Then Return New List(Of String)
+        Return Directory.GetFiles(folder).Select(Function(f) File.ReadAllText(f)).Where(Function(m) m.Contains("To: " & recipient)).ToList()
+    End Function
 
     ' Pumps the message loop until the condition holds; fails after the timeout.
     Public Sub Pump(condition As Func(Of Boolean), Optional seconds As Double = 10)
