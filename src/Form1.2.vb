@@ -666,7 +666,7 @@ Partial Public Class Form1
         If menu_StopPingingText.Checked And _
         Now > EndTime Then
             StartStopAll()
-            rch_A1_results.AppendText("Ping tests stopped per time limit")
+            rch_A1_results.AppendText("Ping tests stopped per time limit" & vbNewLine)
         End If
     End Sub
 

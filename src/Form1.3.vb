@@ -18,14 +18,14 @@ Partial Public Class Form1
             If Results >= 0 Then
                 'Good Ping
                 If Results < 1 Then
-                    ' A sub-millisecond reply comes back as 0 and is counted as 1 ms in the log,
-                    ' the average and the graph.
+                    ' A sub-millisecond reply comes back as 0 and is counted as 1 ms in the average
+                    ' and the graph, and logged as "<1ms".
                     Results = 1
                     AvgMessage = "<"
                 Else
                     AvgMessage = ""
                 End If
-                rch_A2_results.AppendText(DateTime.Now & ": Reply from " & ShortName(2) & ": " & Results.ToString & "ms" & vbNewLine)
+                rch_A2_results.AppendText(DateTime.Now & ": Reply from " & ShortName(2) & ": " & AvgMessage & Results.ToString & "ms" & vbNewLine)
                 ' Running mean, which must be computed before NumGood is incremented. For example,
                 ' an average of 20 over 3 replies plus a new 40 ms gives (20*3+40)/4 = 25.
                 AvgLatency(2) = (AvgLatency(2) * NumGood(2) + Results) / (NumGood(2) + 1)
@@ -92,7 +92,7 @@ Partial Public Class Form1
                 Else
                     AvgMessage = ""
                 End If
-                rch_A3_results.AppendText(DateTime.Now & ": Reply from " & ShortName(3) & ": " & Results.ToString & "ms" & vbNewLine)
+                rch_A3_results.AppendText(DateTime.Now & ": Reply from " & ShortName(3) & ": " & AvgMessage & Results.ToString & "ms" & vbNewLine)
                 AvgLatency(3) = (AvgLatency(3) * NumGood(3) + Results) / (NumGood(3) + 1)
                 NumGood(3) += 1
                 Notifications_Count(3, "UP")
@@ -146,7 +146,7 @@ Partial Public Class Form1
                 Else
                     AvgMessage = ""
                 End If
-                rch_A4_results.AppendText(DateTime.Now & ": Reply from " & ShortName(4) & ": " & Results.ToString & "ms" & vbNewLine)
+                rch_A4_results.AppendText(DateTime.Now & ": Reply from " & ShortName(4) & ": " & AvgMessage & Results.ToString & "ms" & vbNewLine)
 
                 AvgLatency(4) = (AvgLatency(4) * NumGood(4) + Results) / (NumGood(4) + 1)
                 NumGood(4) += 1

@@ -11,8 +11,9 @@ Public Module Program
     Public Const SiteVersion As Double = 10.0
     Public ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
 
-    ' Captions of the message boxes answered since the last Start.
+    ' Captions and texts of the message boxes answered since the last Start.
     Public ReadOnly Boxes As New List(Of String)
+    Public ReadOnly BoxTexts As New List(Of String)
     Public BoxAnswer As DialogResult = DialogResult.OK
     ' What to do, once, with the next window of a form class (by name) when it shows.
     Public ReadOnly OnShown As New Dictionary(Of String, Action(Of Form))
@@ -20,6 +21,7 @@ Public Module Program
     Private Failure As Exception
 
     Private WithEvents Answerer As Windows.Forms.Timer
+    Private ReadOnly Answered As New HashSet(Of Form)
 
     ' A new working folder, then the Form1 default instance shown, its Load done.
     Public Function Start(Optional folder As String = Nothing) As Global.PingTest.Form1
@@ -27,9 +29,10 @@ Public Module Program
         Directory.CreateDirectory(folder)
         Directory.SetCurrentDirectory(folder)
         Boxes.Clear()
+        BoxTexts.Clear()
         OnShown.Clear()
         BoxAnswer = DialogResult.OK
-        If Answerer Is Nothing Then Answerer = New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+        Answerer = New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
         Dim form = Global.PingTest.My.MyProject.Forms.Form1
         form.UpdateSiteDomain = UpdateSite
         form.VersionNum = SiteVersion
@@ -40,12 +43,13 @@ Public Module Program
 
     ' Closes every window and drops the Form1 default instance.
     Public Sub Finish()
-        Dim form = Global.PingTest.My.MyProject.Forms.Form1
+        Dim form = Global.PingTest.My.MyProject.Forms.m_Form1
         For Each window In Application.OpenForms.Cast(Of Form).ToList()
             window.Close()
         Next
-        Pump(Function() form.IsDisposed)
+        If form IsNot Nothing Then Pump(Function() form.IsDisposed)
         Global.PingTest.My.MyProject.Forms.Form1 = Nothing
+        Answerer.Dispose()
         Dim failed = Failure
         Failure = Nothing
         If failed IsNot Nothing Then Throw failed
@@ -57,6 +61,15 @@ Public Module Program
         If Not Directory.Exists(folder) Then Return New List(Of String)
         Return Directory.GetFiles(folder).Select(Function(f) File.ReadAllText(f)).Where(Function(m) m.Contains("To: " & recipient)).ToList()
     End Function
+
+    ' Pings a target of Form1 (1 to 4) with its PING button until the condition holds, then STOP.
+    Public Sub PingUntil(form As Global.PingTest.Form1, target As Integer, address As String, condition As Func(Of Boolean))
+        Dim button = CType(form.Controls.Find("btn_A" & target & "_Ping", True)(0), Button)
+        form.Controls.Find("combo_A" & target, True)(0).Text = address
+        button.PerformClick()
+        Pump(condition)
+        button.PerformClick()
+    End Sub
 
     ' Pumps the message loop until the condition holds; fails after the timeout.
     Public Sub Pump(condition As Func(Of Boolean), Optional seconds As Double = 10)
@@ -87,8 +100,9 @@ Public Module Program
                     If Failure Is Nothing Then Failure = ex
                     box.Close()
                 End Try
-            ElseIf box.GetType().Name = "MessageBoxForm" AndAlso box.Visible Then
+            ElseIf box.GetType().Name = "MessageBoxForm" AndAlso box.Visible AndAlso Answered.Add(box) Then
                 Boxes.Add(box.Text)
+                BoxTexts.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
                 Dim answer = BoxAnswer
                 box.BeginInvoke(Sub() box.DialogResult = answer)
             End If
