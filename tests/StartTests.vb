@@ -26,4 +26,25 @@ Public Class StartTests
         Assert.Equal({"127.0.0.1", "localhost"}, form.combo_A4.Items.Cast(Of String)())
         Assert.Equal(settings, File.ReadAllLines(Path.Combine(folder, "PING", "Settings.txt")))
     End Sub
+
+    <Fact>
+    Public Sub SettingsFileSkipsCommentsKeepsEqualsAndRebuildsAnOldVersion()
+        Dim folder = Path.Combine(Path.GetTempPath(), "pingtest-" & Guid.NewGuid().ToString("N"))
+        Dim settingsFile = Path.Combine(folder, "PING", "Settings.txt")
+        Directory.CreateDirectory(Path.GetDirectoryName(settingsFile))
+        Dim mine = {"# mine", "", "EmailSender=a=b@example.test", "EmailPort=2525", "Threshold_Up=7", "SuccessfulTest=True", "SettingsVersion=9.9"}
+        File.WriteAllLines(settingsFile, mine)
+        Dim form = Start(folder)
+        Assert.Equal("a=b@example.test", form.EmailSender)
+        Assert.Equal(2525, form.EmailPort)
+        Assert.Equal(7, form.Threshold_Up)
+        Assert.True(form.SuccessfulTest)
+        Assert.Equal(mine, File.ReadAllLines(settingsFile))
+        Finish()
+
+        File.WriteAllLines(settingsFile, {"EmailSender=old@example.test", "SettingsVersion=3.4"})
+        form = Start(folder)
+        Assert.Equal("Notifications@PingTest.example", form.EmailSender)
+        Assert.Contains("SettingsVersion=3.5", File.ReadAllLines(settingsFile))
+    End Sub
 End Class

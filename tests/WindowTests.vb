@@ -53,4 +53,28 @@ Public Class WindowTests
         form.OpenComparisonToolStripMenuItem.PerformClick()
         Assert.Equal(2, points)
     End Sub
+
+    <Fact>
+    Public Sub DebugPingsReachOnlyTheTestNetworksOwnAddresses()
+        ' tests/run puts 8.8.8.8 and 8.8.4.4 on the loopback of a network namespace of its own.
+        Assert.Equal("1", Environment.GetEnvironmentVariable("PINGTEST_NETNS"))
+        Dim form = Start()
+        form.DebugMode()
+        form.Menu_Debug_4Pings.PerformClick()
+        Pump(Function() Enumerable.Range(1, 4).All(Function(i) form.NumGood(i) >= 1))
+        form.Menu_StartAll.PerformClick()
+        Assert.Contains(": Reply from 8.8.4.4: ", form.rch_A4_results.Text)
+
+        form.Menu_Debug_4Bad.PerformClick()
+        Assert.Equal("3.3.3.3", form.combo_A3.Text)
+        Pump(Function() Enumerable.Range(1, 4).All(Function(i) form.NumBad(i) >= 1))
+        form.Menu_StartAll.PerformClick()
+        Assert.Contains(": NO RESPONSE", form.rch_A3_results.Text)
+
+        Dim drops = form.NumBad(1)
+        form.Menu_Debug_PingBadThreaded.PerformClick()
+        Pump(Function() form.NumBad(1) = drops + 1)
+        form.Menu_Debug_PingBadNonThreaded.PerformClick()
+        Assert.EndsWith("Pinging fakewebsite.com:" & vbLf & "-1" & vbLf, form.rch_A1_results.Text.Replace(vbCr, ""))
+    End Sub
 End Class
