@@ -1,11 +1,7 @@
 Public Class EmailTests
-    Implements IDisposable
+    Inherits ProgramTest
 
     Private ReadOnly Recipient As String = Guid.NewGuid().ToString("N") & "@example.test"
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Finish()
-    End Sub
 
     ' Options > Email Settings, with the local SMTP server entered.
     Private Function OpenSettings(form As Global.PingTest.Form1) As Global.PingTest.EmailSettings

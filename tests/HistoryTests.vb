@@ -1,9 +1,9 @@
 Public Class HistoryTests
-    Implements IDisposable
+    Inherits ProgramTest
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         Environment.SetEnvironmentVariable("VISUAL", Nothing)
-        Finish()
+        MyBase.Dispose()
     End Sub
 
     Private Shared Function HistoryFile(form As Global.PingTest.Form1) As String

@@ -2,11 +2,7 @@ Imports System.ComponentModel
 Imports System.Reflection
 
 Public Class PingTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Finish()
-    End Sub
+    Inherits ProgramTest
 
     <Fact>
     Public Sub OneTargetRepliesStopsAndIsKeptInHistory()

@@ -109,3 +109,12 @@ Public Module Program
         Next
     End Sub
 End Module
+
+' Every test class closes the program and its windows after each of its tests.
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Finish()
+    End Sub
+End Class

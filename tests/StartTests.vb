@@ -1,9 +1,5 @@
 Public Class StartTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Finish()
-    End Sub
+    Inherits ProgramTest
 
     <Fact>
     Public Sub FirstStartWritesDefaultsAndSecondStartReadsThem()

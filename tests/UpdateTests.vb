@@ -1,9 +1,5 @@
 Public Class UpdateTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Finish()
-    End Sub
+    Inherits ProgramTest
 
     Private Shared Sub CheckNow(form As Global.PingTest.Form1, item As ToolStripMenuItem)
         item.PerformClick()

@@ -1,11 +1,7 @@
 Imports System.Windows.Forms.DataVisualization.Charting
 
 Public Class WindowTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Finish()
-    End Sub
+    Inherits ProgramTest
 
     <Fact>
     Public Sub AboutShowsVersionAndItsCheckboxTurnsDebugModeOnAndOff()
