@@ -14,7 +14,6 @@ Public Module Program
     ' Captions and texts of the message boxes answered since the last Start.
     Public ReadOnly Boxes As New List(Of String)
     Public ReadOnly BoxTexts As New List(Of String)
-    Public BoxAnswer As DialogResult = DialogResult.OK
     ' What to do, once, with the next window of a form class (by name) when it shows.
     Public ReadOnly OnShown As New Dictionary(Of String, Action(Of Form))
     ' The first failure inside such an action; Finish throws it.
@@ -23,15 +22,19 @@ Public Module Program
     Private WithEvents Answerer As Windows.Forms.Timer
     Private ReadOnly Answered As New HashSet(Of Form)
 
-    ' A new working folder, then the Form1 default instance shown, its Load done.
+    ' A new, empty working folder.
+    Public Function NewFolder() As String
+        Return Path.Combine(Path.GetTempPath(), "pingtest-" & Guid.NewGuid().ToString("N"))
+    End Function
+
+    ' In a new working folder unless one is given, the Form1 default instance shown, its Load done.
     Public Function Start(Optional folder As String = Nothing) As Global.PingTest.Form1
-        If folder Is Nothing Then folder = Path.Combine(Path.GetTempPath(), "pingtest-" & Guid.NewGuid().ToString("N"))
+        If folder Is Nothing Then folder = NewFolder()
         Directory.CreateDirectory(folder)
         Directory.SetCurrentDirectory(folder)
         Boxes.Clear()
         BoxTexts.Clear()
         OnShown.Clear()
-        BoxAnswer = DialogResult.OK
         Answerer = New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
         Dim form = Global.PingTest.My.MyProject.Forms.Form1
         form.UpdateSiteDomain = UpdateSite
@@ -87,7 +90,7 @@ Public Module Program
         Pump(Function() Now > deadline, seconds + 1)
     End Sub
 
-    ' Closes every open message box, on whichever thread it runs, with BoxAnswer, and hands each
+    ' Answers every open message box with OK, on whichever thread it runs, and hands each
     ' window awaited in OnShown to its action.
     Private Sub Answer() Handles Answerer.Tick
         For Each box In Application.OpenForms.Cast(Of Form).ToList()
@@ -103,8 +106,7 @@ Public Module Program
             ElseIf box.GetType().Name = "MessageBoxForm" AndAlso box.Visible AndAlso Answered.Add(box) Then
                 Boxes.Add(box.Text)
                 BoxTexts.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-                Dim answer = BoxAnswer
-                box.BeginInvoke(Sub() box.DialogResult = answer)
+                box.BeginInvoke(Sub() box.DialogResult = DialogResult.OK)
             End If
         Next
     End Sub

@@ -25,7 +25,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub SettingsFileSkipsCommentsKeepsEqualsAndRebuildsAnOldVersion()
-        Dim folder = Path.Combine(Path.GetTempPath(), "pingtest-" & Guid.NewGuid().ToString("N"))
+        Dim folder = NewFolder()
         Dim settingsFile = Path.Combine(folder, "PING", "Settings.txt")
         Directory.CreateDirectory(Path.GetDirectoryName(settingsFile))
         Dim mine = {"# mine", "", "EmailSender=a=b@example.test", "EmailPort=2525", "Threshold_Up=7", "SuccessfulTest=True", "SettingsVersion=9.9"}

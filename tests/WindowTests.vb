@@ -1,5 +1,3 @@
-Imports System.Windows.Forms.DataVisualization.Charting
-
 Public Class WindowTests
     Inherits ProgramTest
 

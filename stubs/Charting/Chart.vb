@@ -57,10 +57,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Legends As New NamedCollection(Of Legend)
         Public ReadOnly Property Series As New NamedCollection(Of Series)
 
-        Public Sub New()
-            DoubleBuffered = True
-        End Sub
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
