@@ -250,6 +250,7 @@ Partial Public Class Form1
         lbl_DownSince1.Visible = False
         ' Resets the outage state so the next drop starts a new outage.
         LastPingGood(1) = True
+        DownSinceVisible(1) = False
     End Sub
     Private Sub Ping2() Handles btn_A2_Ping.Click
         If PingOn(2) = False Then
@@ -299,6 +300,7 @@ Partial Public Class Form1
         Chart2.Series("Series1").Points.Clear()
         lbl_DownSince2.Visible = False
         LastPingGood(2) = True
+        DownSinceVisible(2) = False
     End Sub
 
     Private Sub Ping3() Handles btn_A3_Ping.Click
@@ -349,6 +351,7 @@ Partial Public Class Form1
         Chart3.Series("Series1").Points.Clear()
         lbl_DownSince3.Visible = False
         LastPingGood(3) = True
+        DownSinceVisible(3) = False
     End Sub
 
     Private Sub Ping4() Handles btn_A4_Ping.Click
@@ -399,6 +402,7 @@ Partial Public Class Form1
         Chart4.Series("Series1").Points.Clear()
         lbl_DownSince4.Visible = False
         LastPingGood(4) = True
+        DownSinceVisible(4) = False
     End Sub
 
     '------------------------------------------------------------------------------------

@@ -69,6 +69,9 @@ Public Class PingTests
         Assert.Equal("  START ALL  ", form.Menu_StartAll.Text)
         Assert.Contains(": Reply from localhost: ", form.rch_A2_results.Text)
 
+        ' Clear ends an outage: a later reply of any target does not bring its Down Since back.
+        form.UpdateOutage(2, False)
+        form.UpdateOutage(4, False)
         form.btn_A2_clear.PerformClick()
         Assert.Equal("", form.combo_A2.Text & form.txt_Description2.Text & form.rch_A2_results.Text & form.rch_A2_drops.Text)
         Assert.Equal({"0", "0", ""}, {form.lbl_A2_success.Text, form.lbl_A2_drops.Text, form.lbl_A2_percent.Text})
@@ -77,6 +80,8 @@ Public Class PingTests
         form.Menu_ClearAll.PerformClick()
         Assert.Equal("", form.combo_A4.Text & form.rch_A4_results.Text & form.rch_A1_results.Text)
         Assert.Equal(0, form.NumGood(4))
+        form.UpdateOutage(1, True)
+        Assert.False(form.lbl_DownSince2.Visible Or form.lbl_DownSince4.Visible)
 
         ' A target whose panel is hidden does not start.
         form.NumPings2.PerformClick()
