@@ -21,13 +21,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Enum LegendTableStyle
         Auto
         Wide
-        Tall
     End Enum
 
     Public Enum ChartDashStyle
         NotSet
         Dash
-        Solid
     End Enum
 
     Public Class ChartNamedElement
