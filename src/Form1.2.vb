@@ -150,13 +150,17 @@ Partial Public Class Form1
         Me.MaximumSize = Me.MaxSize
 
         'Create the program file if it doesn't exist
-        If Not Directory.Exists(ProgramDir) Then
-            Directory.CreateDirectory(ProgramDir)
-        End If
+        Try
+            If Not Directory.Exists(ProgramDir) Then
+                Directory.CreateDirectory(ProgramDir)
+            End If
 
-        If Not Directory.Exists(LogDir) Then
-            Directory.CreateDirectory(LogDir)
-        End If
+            If Not Directory.Exists(LogDir) Then
+                Directory.CreateDirectory(LogDir)
+            End If
+        Catch ex As Exception
+            UnableToWrite("Could not create folder " + LogDir)
+        End Try
 
         Menu_StartAll.Visible = False
 
@@ -253,10 +257,13 @@ Partial Public Class Form1
 
     Private Sub BuildNewSettingsFile()
         Try
-            ' Save errors are swallowed here. Whether the file exists afterwards decides between a
-            ' warning and a reread.
+            ' A save error gives the warning and keeps what was read, so an older file that can't
+            ' be replaced is not read again. Otherwise whether the file exists afterwards decides
+            ' between a warning and a reread.
             rch_SettingsDefault.SaveFile(ProgramDir + "\" + SettingsFile, RichTextBoxStreamType.PlainText)
         Catch ex As Exception
+            UnableToWrite("Could not save settings file in " + ProgramDir)
+            Exit Sub
         End Try
 
         If Not File.Exists(ProgramDir + "\" + SettingsFile) Then
@@ -464,7 +471,11 @@ Partial Public Class Form1
             End If
         Next
 
-        rch_DefaultIPHistory.SaveFile(ProgramDir + "\" + HistoryFile, RichTextBoxStreamType.PlainText)
+        Try
+            rch_DefaultIPHistory.SaveFile(ProgramDir + "\" + HistoryFile, RichTextBoxStreamType.PlainText)
+        Catch ex As Exception
+            UnableToWrite("Could not save target history in " + ProgramDir)
+        End Try
     End Sub
 #End Region
 
@@ -509,7 +520,9 @@ Partial Public Class Form1
 
 #Region "Panel & Window Resizing"
     Private Sub combo_NumChecks_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles combo_NumChecks.SelectedIndexChanged
-        Panel2.Visible = Not (Panel3.Visible = Panel4.Visible)
+        Panel2.Visible = False
+        Panel3.Visible = False
+        Panel4.Visible = False
 
         Me.panel_top.Width = TopPanelBaseWidth
         Me.Width = FormBaseWidth

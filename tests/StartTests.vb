@@ -43,4 +43,39 @@ Public Class StartTests
         Assert.Equal("Notifications@PingTest.example", form.EmailSender)
         Assert.Contains("SettingsVersion=3.5", File.ReadAllLines(settingsFile))
     End Sub
+
+    ' chattr +i: not even root, who runs the tests, can write there.
+    Private Shared Sub Unwritable(writable As Boolean, ParamArray paths As String())
+        Process.Start("chattr", If(writable, "-i ", "+i ") & String.Join(" ", paths)).WaitForExit()
+    End Sub
+
+    <Fact>
+    Public Sub FolderThatCannotBeWrittenWarnsOnceAndStartsWithWhatItHas()
+        Dim folder = NewFolder()
+        Directory.CreateDirectory(folder)
+        Unwritable(False, folder)
+        Try
+            Dim form = Start(folder)
+            Assert.Equal({"Error writing file or folder"}, Boxes)
+            Assert.Equal({"8.8.8.8", "8.8.4.4"}, form.combo_A1.Items.Cast(Of String)())
+            Finish()
+        Finally
+            Unwritable(True, folder)
+        End Try
+
+        ' An older settings file that can't be replaced is kept as read; no history file is made.
+        Dim ping = Path.Combine(folder, "PING")
+        Directory.CreateDirectory(ping)
+        File.WriteAllLines(Path.Combine(ping, "Settings.txt"), {"EmailSender=old@example.test", "SettingsVersion=3.4"})
+        Unwritable(False, ping, Path.Combine(ping, "Settings.txt"))
+        Try
+            Dim form = Start(folder)
+            Assert.Equal({"Error writing file or folder"}, Boxes)
+            Assert.Equal("old@example.test", form.EmailSender)
+            Assert.Equal({"8.8.8.8", "8.8.4.4"}, form.combo_A1.Items.Cast(Of String)())
+            Assert.Equal("v10", form.lbl_version.Text)
+        Finally
+            Unwritable(True, ping, Path.Combine(ping, "Settings.txt"))
+        End Try
+    End Sub
 End Class
