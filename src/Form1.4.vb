@@ -329,6 +329,9 @@ Partial Public Class Form1
 
 #Region "Emailing"
 
+    ' Mails asked for while another is being sent, as {theTarget, subject, body}.
+    Private WaitingEmails As New Queue(Of String())
+
     Public Sub SendEmail(theTarget As String, subject As String, Optional body As String = "")
         If BGWEmail.IsBusy = False Then
             Dim email As New EmailMessage
@@ -338,6 +341,8 @@ Partial Public Class Form1
             email.Body = body
 
             BGWEmail.RunWorkerAsync(email)
+        Else
+            WaitingEmails.Enqueue({theTarget, subject, body})
         End If
     End Sub
 
@@ -352,6 +357,8 @@ Partial Public Class Form1
             smtp.Credentials = CredentialCache.DefaultNetworkCredentials
             smtp.Port = EmailPort 'Required for gmail: 25 [may be set to 465 instead for ssl, might be available if port 25 is blocked or something]
             smtp.Send(mail)
+            smtp.Dispose()
+            mail.Dispose()
             mail = Nothing
             SuccessfulTest = True
         Catch ex As Exception
@@ -363,6 +370,11 @@ Partial Public Class Form1
     End Sub
     Private Sub BG_Complete_Email(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGWEmail.RunWorkerCompleted
         'e.Result holds any results to pass back. This isn't used in any way.
+        'Sends the next mail that waited for this one
+        If WaitingEmails.Count > 0 Then
+            Dim waiting = WaitingEmails.Dequeue()
+            SendEmail(waiting(0), waiting(1), waiting(2))
+        End If
     End Sub
 
     'Always run when email settings are opened
@@ -557,7 +569,7 @@ Partial Public Class Form1
         If NewestVersionDbl > VersionNum Then
             'There's an update, ask the user if they want to download it now
             If MsgBox("Version " & NewestVersionDbl.ToString & " is now available." & vbCr & vbCr & "Click OK to close the program and update.", MsgBoxStyle.OkCancel, "Update Found") = MsgBoxResult.Ok Then
-                UpdateNow(NewestVersionDbl, DownloadLocation)
+                Invoke(Sub() UpdateNow(NewestVersionDbl, DownloadLocation))
             End If
         End If
     End Sub

@@ -87,10 +87,10 @@ Public Class EmailTests
         form.combo_A1.Text = "127.0.0.1"
         form.txt_Description1.Text = "Loopback"
         form.DebugMode()
+        ' All at once: "is back up" is asked for while "is down" is still being sent.
         For Each button In {form.btn_TestDown, form.btn_TestDown, form.btn_TestDown, form.btn_TestDown,
                             form.btn_TestUp, form.btn_TestUp, form.btn_TestUp, form.btn_TestUp}
             button.PerformClick()
-            Pump(Function() Not form.BGWEmail.IsBusy)
         Next
         Pump(Function() MailsTo(Recipient).Count = 3)
         Wait(0.5)
