@@ -70,7 +70,6 @@ Public Class EmailSettings
     End Sub
 
     Private Sub CheckForEmptyFields() Handles txt_Recipient.TextChanged, txt_Sender.TextChanged, txt_Server.TextChanged, txt_Subject.TextChanged
-        If StillLoadingChillOut = True Then Exit Sub
         If txt_Recipient.Text = "" Then
             lbl_Recipient.ForeColor = Color.Red
         Else
@@ -95,6 +94,7 @@ Public Class EmailSettings
             btn_SendTestEmail.Enabled = False
             btn_Save.Enabled = False
         End If
+        If StillLoadingChillOut = True Then Exit Sub
         ChangeSinceLastSave = True
         btn_Close.Text = "Cancel"
     End Sub

@@ -247,6 +247,9 @@ Partial Public Class Form1
         NumGood(1) = 0
         NumBad(1) = 0
         Chart1.Series("Series1").Points.Clear()
+        ' The X values start at 1 again, so the axis limits go back to automatic.
+        Chart1.ChartAreas("ChartArea1").AxisX.Minimum = Double.NaN
+        Chart1.ChartAreas("ChartArea1").AxisX.Maximum = Double.NaN
         lbl_DownSince1.Visible = False
         ' Resets the outage state so the next drop starts a new outage.
         LastPingGood(1) = True
@@ -298,6 +301,8 @@ Partial Public Class Form1
         NumGood(2) = 0
         NumBad(2) = 0
         Chart2.Series("Series1").Points.Clear()
+        Chart2.ChartAreas("ChartArea1").AxisX.Minimum = Double.NaN
+        Chart2.ChartAreas("ChartArea1").AxisX.Maximum = Double.NaN
         lbl_DownSince2.Visible = False
         LastPingGood(2) = True
         DownSinceVisible(2) = False
@@ -349,6 +354,8 @@ Partial Public Class Form1
         NumGood(3) = 0
         NumBad(3) = 0
         Chart3.Series("Series1").Points.Clear()
+        Chart3.ChartAreas("ChartArea1").AxisX.Minimum = Double.NaN
+        Chart3.ChartAreas("ChartArea1").AxisX.Maximum = Double.NaN
         lbl_DownSince3.Visible = False
         LastPingGood(3) = True
         DownSinceVisible(3) = False
@@ -400,6 +407,8 @@ Partial Public Class Form1
         NumGood(4) = 0
         NumBad(4) = 0
         Chart4.Series("Series1").Points.Clear()
+        Chart4.ChartAreas("ChartArea1").AxisX.Minimum = Double.NaN
+        Chart4.ChartAreas("ChartArea1").AxisX.Maximum = Double.NaN
         lbl_DownSince4.Visible = False
         LastPingGood(4) = True
         DownSinceVisible(4) = False
@@ -515,17 +524,17 @@ Partial Public Class Form1
 
     Private Sub PickAnAddress1() Handles combo_A1.SelectedIndexChanged
         ' The combo item order must match the IPHistory_description order, since the index is used
-        ' directly.
-        txt_Description1.Text = IPHistory_description(combo_A1.SelectedIndex)
+        ' directly. An index of -1, no item picked, leaves the description as it is.
+        If combo_A1.SelectedIndex >= 0 Then txt_Description1.Text = IPHistory_description(combo_A1.SelectedIndex)
     End Sub
     Private Sub PickAnAddress2() Handles combo_A2.SelectedIndexChanged
-        txt_Description2.Text = IPHistory_description(combo_A2.SelectedIndex)
+        If combo_A2.SelectedIndex >= 0 Then txt_Description2.Text = IPHistory_description(combo_A2.SelectedIndex)
     End Sub
     Private Sub PickAnAddress3() Handles combo_A3.SelectedIndexChanged
-        txt_Description3.Text = IPHistory_description(combo_A3.SelectedIndex)
+        If combo_A3.SelectedIndex >= 0 Then txt_Description3.Text = IPHistory_description(combo_A3.SelectedIndex)
     End Sub
     Private Sub PickAnAddress4() Handles combo_A4.SelectedIndexChanged
-        txt_Description4.Text = IPHistory_description(combo_A4.SelectedIndex)
+        If combo_A4.SelectedIndex >= 0 Then txt_Description4.Text = IPHistory_description(combo_A4.SelectedIndex)
     End Sub
 
     '------------------------------------------------------------------------------------
@@ -790,6 +799,8 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             PingABitch = -1
+        Finally
+            Ping.Dispose()
         End Try
 
     End Function
