@@ -146,7 +146,7 @@ Partial Public Class Form1
         lbl_Copyright.Text = Copyright_Short
 
         'Get form back to square 1
-        Me.MaxSize = New System.Drawing.Size(FormBaseWidth, 1200)
+        Me.MaxSize = New System.Drawing.Size(FormBaseWidth, MaxHeight)
         Me.MaximumSize = Me.MaxSize
 
         'Create the program file if it doesn't exist
@@ -531,21 +531,21 @@ Partial Public Class Form1
 
         If combo_NumChecks.SelectedIndex = 1 Then
             Panel2.Visible = True
-            Me.panel_top.Width = TopPanelBaseWidth + 350
-            Me.Width = FormBaseWidth + 350
+            Me.panel_top.Width = TopPanelBaseWidth + PanelWidth
+            Me.Width = FormBaseWidth + PanelWidth
             Menu_StartAll.Visible = True
         ElseIf combo_NumChecks.SelectedIndex = 2 Then
             Panel2.Visible = True
             Panel3.Visible = True
-            Me.panel_top.Width = TopPanelBaseWidth + 700
-            Me.Width = FormBaseWidth + 700
+            Me.panel_top.Width = TopPanelBaseWidth + 2 * PanelWidth
+            Me.Width = FormBaseWidth + 2 * PanelWidth
             Menu_StartAll.Visible = True
         ElseIf combo_NumChecks.SelectedIndex = 3 Then
             Panel2.Visible = True
             Panel3.Visible = True
             Panel4.Visible = True
-            Me.panel_top.Width = TopPanelBaseWidth + 1050
-            Me.Width = FormBaseWidth + 1050
+            Me.panel_top.Width = TopPanelBaseWidth + 3 * PanelWidth
+            Me.Width = FormBaseWidth + 3 * PanelWidth
             Menu_StartAll.Visible = True
         End If
     End Sub
@@ -574,7 +574,7 @@ Partial Public Class Form1
 
     Private Sub SetPingsTo2() Handles NumPings2.Click
         ' Minimum and maximum widths are equal, so only the height can be resized (525 to 1200).
-        ' Example: 360 + 350 = 710 for two panels. The literal 350 below matches PanelWidth.
+        ' Example: 360 + 350 = 710 for two panels.
         Me.MaxSize = New System.Drawing.Size(FormBaseWidth + 1 * PanelWidth, MaxHeight)
         Me.MinSize = New System.Drawing.Size(FormBaseWidth + 1 * PanelWidth, MinHeight)
         Me.MaximumSize = Me.MaxSize
@@ -583,8 +583,8 @@ Partial Public Class Form1
         Panel2.Visible = True
         Panel3.Visible = False
         Panel4.Visible = False
-        Me.panel_top.Width = TopPanelBaseWidth + 350
-        Me.Width = FormBaseWidth + 350
+        Me.panel_top.Width = TopPanelBaseWidth + PanelWidth
+        Me.Width = FormBaseWidth + PanelWidth
         Menu_StartAll.Visible = True
 
         NumPings1.Checked = False
@@ -604,8 +604,8 @@ Partial Public Class Form1
         Panel2.Visible = True
         Panel3.Visible = True
         Panel4.Visible = False
-        Me.panel_top.Width = TopPanelBaseWidth + 700
-        Me.Width = FormBaseWidth + 700
+        Me.panel_top.Width = TopPanelBaseWidth + 2 * PanelWidth
+        Me.Width = FormBaseWidth + 2 * PanelWidth
         Menu_StartAll.Visible = True
 
         NumPings1.Checked = False
@@ -625,8 +625,8 @@ Partial Public Class Form1
         Panel2.Visible = True
         Panel3.Visible = True
         Panel4.Visible = True
-        Me.panel_top.Width = TopPanelBaseWidth + 1050
-        Me.Width = FormBaseWidth + 1050
+        Me.panel_top.Width = TopPanelBaseWidth + 3 * PanelWidth
+        Me.Width = FormBaseWidth + 3 * PanelWidth
         Menu_StartAll.Visible = True
 
         NumPings1.Checked = False

@@ -417,10 +417,10 @@ Partial Public Class Form1
     '------------------------------------------------------------------------------------
 
     Public Function GenerateShortName(longname As String) As String
-        ' Longer names become the first 14 characters plus "~", 15 in all. A name of exactly 15
-        ' characters is kept as is. A Nothing name would throw here.
-        If longname.Length > 15 Then
-            Return longname.Substring(0, 14) & "~"
+        ' Names longer than MaxAddressLength (15) become their first 14 characters plus "~", 15 in
+        ' all. A name of exactly 15 characters is kept as is. A Nothing name would throw here.
+        If longname.Length > MaxAddressLength Then
+            Return longname.Substring(0, MaxAddressLength - 1) & "~"
         Else
             Return longname
         End If
