@@ -18,24 +18,4 @@ Partial Public Class Form1
         Public Body As String  'the body of the email message 
     End Structure
 
-    'Menu Check For Updates button
-
-    'Background Worker for checking for updates
-
-    'Quiet Check For Updates Button
-
-    'Test Email Button
-
-    'Sent Email
-
-    'ToolTips
-
-    'Access Point 2 Status
-
-    'Update Script Button
-
-    'Access Point 3 Status
-
-    'Access point 4 Status
-
 End Class

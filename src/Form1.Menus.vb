@@ -5,28 +5,7 @@ Imports System.Net.Mail
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Global Variables"
-    'Version
-
-    'Update variables, edit within UpdateSiteDomain.vb
-
-    'Varialbes to change behavior at End Time
-
-    'Email variables 
-
-    'Variables for help with git update
-
-    'Variables for expanding and collapsing output window
-
-    'Set timer interval
-
-    'Holder variable for debug mode:
-
-#End Region
-
 #Region "Controls"
-    'Required by the Windows Form Designer
-
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -42,7 +21,6 @@ Partial Public Class Form1
 #End Region
 
 #Region "EXPAND / COLLAPSE"
-    'Section 1:
     Private Sub Expand2() Handles btn_A2_Expand.Click
         Dim WhichSetting = 1
         If ResultsExpanded(2) = True Then

@@ -36,18 +36,10 @@ Partial Public Class Form1
     ''' </summary>
     Private MaxSize As Size             ' The maximum FORM size
     Private MinSize As Size             ' THe minimum FORM size
-    ' Size settings for the individual tests and their Results areas
-    ' Settings for istograms
     ' Settings for the data arrays for each PingSet
     Private MasterIP() As ArrayList
     Private MasterTime() As ArrayList
     Private MasterResult() As ArrayList
-    'Settings for each Address instance object
-    ' General fonts
-    ' Debugging settings
-
-
-    'Settings for DebugModeOn...............................................................
 
 
     'Required by the Windows Form Designer
