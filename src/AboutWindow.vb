@@ -39,7 +39,7 @@ Public Class AboutWindow
         chk_Debug.Text = "     "
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_Close.Click
+    Private Sub btn_Close_Click(sender As Object, e As EventArgs) Handles btn_Close.Click
         Me.Close()
     End Sub
 

@@ -280,8 +280,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OpenComparisonToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenComparisonToolStripMenuItem.Click
-        Dim Testing As New Correlation
-        Testing.ShowDialog()
+        Dim ComparisonWindow As New Correlation
+        ComparisonWindow.ShowDialog()
     End Sub
 
     Private Sub TESTUP() Handles btn_TestUp.Click
@@ -515,13 +515,13 @@ Partial Public Class Form1
         'Get my web results
         Try
             Dim myWebRequest As WebRequest = WebRequest.Create(UpdateSiteDomain & "/version.html")
-            Dim myHttpRequest As HttpWebResponse = myWebRequest.GetResponse()
-            Dim myData As Stream = myHttpRequest.GetResponseStream()
+            Dim myHttpResponse As HttpWebResponse = myWebRequest.GetResponse()
+            Dim myData As Stream = myHttpResponse.GetResponseStream()
             Dim myWebReader As New StreamReader(myData)
             WebsiteResults = myWebReader.ReadToEnd() 'dumps Version-file into the websiteresults object
             myWebReader.Close()
             myData.Close()
-            myHttpRequest.Close()
+            myHttpResponse.Close()
         Catch ex As Exception
             'Cannot get webpage data, quit and display error
             If e.Argument = False Then

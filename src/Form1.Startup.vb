@@ -488,31 +488,29 @@ Partial Public Class Form1
 
         Label9.Text = DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss")
 
-        Dim ec As Boolean = True
+        Dim IsUp As Boolean = True
 
         For i = 0 To 999
             MasterList(i, 0) = "Test IP"
             MasterList(i, 1) = DateTime.Now.AddSeconds(i).ToString("yyyy-MM-dd HH:mm:ss")
-            MasterList(i, 2) = ec.ToString
-            ec = Not ec
+            MasterList(i, 2) = IsUp.ToString
+            IsUp = Not IsUp
         Next
 
-        Dim path As String = ""
-        Dim appPath As String = Application.StartupPath + "\myarray.txt"
 
-        Dim ttt As String = ""
-        Dim sss As String = ""
+        Dim RowText As String = ""
+        Dim Separator As String = ""
 
         ' Appends to test.csv in the working directory, so each call adds another 1000 rows.
         Using outFile As StreamWriter = File.AppendText("test.csv")
             For i = 0 To 999
-                ttt = ""
-                sss = ","
+                RowText = ""
+                Separator = ","
                 For j = 0 To 2
-                    If j = 2 Then sss = ""
-                    ttt += MasterList(i, j) + sss
+                    If j = 2 Then Separator = ""
+                    RowText += MasterList(i, j) + Separator
                 Next
-                outFile.WriteLine(ttt)
+                outFile.WriteLine(RowText)
             Next
             outFile.Close()
         End Using
@@ -745,7 +743,7 @@ Partial Public Class Form1
         If (PingTimer.Enabled Or DebugOverride) And Not BGW1.CancellationPending Then
             DebugOverride = False
             'this is the end of the asyncronous routine to run a ping after the bg core does its thing.
-            Dim BurpToAppend As String
+            Dim TimePrefix As String
             Dim PingTime As Double = e.Result
             If PingTime >= 0 Then 'if it does have a good ping time in MS
                 ' A sub-millisecond reply is counted as 1 ms in the average and graph, and shown
@@ -753,11 +751,11 @@ Partial Public Class Form1
                 ' response.
                 If PingTime < 1 Then
                     PingTime = 1
-                    BurpToAppend = "<"
+                    TimePrefix = "<"
                 Else
-                    BurpToAppend = ""
+                    TimePrefix = ""
                 End If
-                rch_A1_results.AppendText(Now & ": Reply from " & ShortName(1) & ": " & BurpToAppend & PingTime.ToString & "ms" & vbNewLine)
+                rch_A1_results.AppendText(Now & ": Reply from " & ShortName(1) & ": " & TimePrefix & PingTime.ToString & "ms" & vbNewLine)
                 ' This is a running mean over good replies only, and it must run before NumGood is
                 ' incremented. Example: an average of 20 over 3 replies plus a new 40 gives
                 ' (20×3+40)/4 = 25.

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub BG_Complete_Ping2(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGW2.RunWorkerCompleted
         If PingTimer.Enabled And BGW2.CancellationPending = False Then
-            Dim AvgMessage As String
+            Dim TimePrefix As String
             ' PingABitch returns -1 for every failure, so any negative result means a drop and
             ' zero or more means a reply in milliseconds.
             Dim Results As Double = e.Result
@@ -21,11 +21,11 @@ Partial Public Class Form1
                     ' A sub-millisecond reply comes back as 0 and is counted as 1 ms in the average
                     ' and the graph, and logged as "<1ms".
                     Results = 1
-                    AvgMessage = "<"
+                    TimePrefix = "<"
                 Else
-                    AvgMessage = ""
+                    TimePrefix = ""
                 End If
-                rch_A2_results.AppendText(DateTime.Now & ": Reply from " & ShortName(2) & ": " & AvgMessage & Results.ToString & "ms" & vbNewLine)
+                rch_A2_results.AppendText(DateTime.Now & ": Reply from " & ShortName(2) & ": " & TimePrefix & Results.ToString & "ms" & vbNewLine)
                 ' Running mean, which must be computed before NumGood is incremented. For example,
                 ' an average of 20 over 3 replies plus a new 40 ms gives (20*3+40)/4 = 25.
                 AvgLatency(2) = (AvgLatency(2) * NumGood(2) + Results) / (NumGood(2) + 1)
@@ -82,17 +82,17 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub BG_Complete_Ping3(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGW3.RunWorkerCompleted
         If PingTimer.Enabled And BGW3.CancellationPending = False Then
-            Dim AvgMessage As String
+            Dim TimePrefix As String
             Dim Results As Double = e.Result
             If Results >= 0 Then
                 'Good Ping
                 If Results < 1 Then
                     Results = 1
-                    AvgMessage = "<"
+                    TimePrefix = "<"
                 Else
-                    AvgMessage = ""
+                    TimePrefix = ""
                 End If
-                rch_A3_results.AppendText(DateTime.Now & ": Reply from " & ShortName(3) & ": " & AvgMessage & Results.ToString & "ms" & vbNewLine)
+                rch_A3_results.AppendText(DateTime.Now & ": Reply from " & ShortName(3) & ": " & TimePrefix & Results.ToString & "ms" & vbNewLine)
                 AvgLatency(3) = (AvgLatency(3) * NumGood(3) + Results) / (NumGood(3) + 1)
                 NumGood(3) += 1
                 Notifications_Count(3, "UP")
@@ -136,17 +136,17 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub BG_Complete_Ping4(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGW4.RunWorkerCompleted
         If PingTimer.Enabled And BGW4.CancellationPending = False Then
-            Dim AvgMessage As String
+            Dim TimePrefix As String
             Dim Results As Double = e.Result
             If Results >= 0 Then
                 'Good Ping
                 If Results < 1 Then
                     Results = 1
-                    AvgMessage = "<"
+                    TimePrefix = "<"
                 Else
-                    AvgMessage = ""
+                    TimePrefix = ""
                 End If
-                rch_A4_results.AppendText(DateTime.Now & ": Reply from " & ShortName(4) & ": " & AvgMessage & Results.ToString & "ms" & vbNewLine)
+                rch_A4_results.AppendText(DateTime.Now & ": Reply from " & ShortName(4) & ": " & TimePrefix & Results.ToString & "ms" & vbNewLine)
 
                 AvgLatency(4) = (AvgLatency(4) * NumGood(4) + Results) / (NumGood(4) + 1)
                 NumGood(4) += 1
@@ -828,11 +828,11 @@ Partial Public Class Form1
     Private Sub Expand1() Handles btn_A1_Expand.Click
 
         ' Passes 0 when target 1 is already expanded and 1 otherwise.
-        Dim expand1value As Integer = 1
+        Dim WhichSetting As Integer = 1
         If ResultsExpanded(1) = True Then
-            expand1value = 0
+            WhichSetting = 0
         End If
-        ExpandResults1(expand1value)
+        ExpandResults1(WhichSetting)
     End Sub
 
 End Class
